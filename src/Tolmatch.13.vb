@@ -160,6 +160,59 @@ Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.Event
 	' a False flag ends the click with nothing spoken.
 	If (SLOVO <> "") And (UcanSpeak = True) Then AxTextToSpeech1.Speak(SLOVO)
 End Sub
+
+''' <summary>
+''' Fills alfavite with the 44 characters the on-screen keys type, end marks aside: the letters of
+''' Button7 to Button39, the digits of btn0 to btn9 and the space of btnSpace.
+''' </summary>
+Private Sub alfaviteFILL()
+	Dim bukvy As String = "ЁЙЦУКЕНГШЩЗХЪФЫВАПРОЛДЖЭЯЧСМИТЬБЮ0123456789 "
+	Dim i As Integer
+	For i = 0 To 43
+		alfavite(i) = bukvy.Substring(i, 1)
+	Next
+End Sub
+
+''' <summary>
+''' Copies the 27 boxes into textVboxe(1 To 27) and sets UcanSpeak only when every box is empty or
+''' holds one character from alfavite or one end mark, "!" or "?".
+''' </summary>
+Private Sub MoznoGovorit()
+	textVboxe(1) = Text1.Text
+	textVboxe(2) = Text2.Text
+	textVboxe(3) = Text3.Text
+	textVboxe(4) = Text4.Text
+	textVboxe(5) = Text5.Text
+	textVboxe(6) = Text6.Text
+	textVboxe(7) = Text7.Text
+	textVboxe(8) = Text8.Text
+	textVboxe(9) = Text9.Text
+	textVboxe(10) = Tex10.Text
+	textVboxe(11) = Text11.Text
+	textVboxe(12) = Text12.Text
+	textVboxe(13) = Text13.Text
+	textVboxe(14) = Text14.Text
+	textVboxe(15) = Text15.Text
+	textVboxe(16) = Text16.Text
+	textVboxe(17) = Text17.Text
+	textVboxe(18) = Text18.Text
+	textVboxe(19) = Text19.Text
+	textVboxe(20) = Text20.Text
+	textVboxe(21) = Text21.Text
+	textVboxe(22) = Text22.Text
+	textVboxe(23) = Text23.Text
+	textVboxe(24) = Text24.Text
+	textVboxe(25) = Text25.Text
+	textVboxe(26) = Text26.Text
+	textVboxe(27) = Text27.Text
+	Dim i As Integer
+	For i = 1 To 27
+		If textVboxe(i) <> "" And textVboxe(i) <> "!" And textVboxe(i) <> "?" Then
+			If Array.IndexOf(alfavite, textVboxe(i)) < 0 Then Exit Sub
+		End If
+	Next
+	UcanSpeak = True
+End Sub
 Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
 
 	Text1.Clear()

@@ -32,11 +32,6 @@ Partial Public Class Tolmatch
 #Region " Windows Form Designer generated code "
 
     ''' <summary>
-    ''' This has no As clause, so its type depends on Option Infer: Boolean when on, Object when
-    ''' off, where comparisons become late-bound.
-    ''' </summary>
-    Dim pickTime = False
-    ''' <summary>
     ''' Starts at 0.
     ''' </summary>
     Dim PlayersCNTR As Integer = 0
