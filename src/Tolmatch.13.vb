@@ -581,5 +581,79 @@ Private Sub btn180_Click(ByVal sender As System.Object, ByVal e As System.EventA
 	End Try
 
 End Sub
+Private Sub btn160_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn160.Click
+	Try
+		AxTextToSpeech1.Speed = 160
+	Catch ex As Exception
+	End Try
+End Sub
+Private Sub btn140_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn140.Click
+	Try
+		AxTextToSpeech1.Speed = 140
+	Catch ex As Exception
+	End Try
+End Sub
+Private Sub btn120_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn120.Click
+	Try
+		AxTextToSpeech1.Speed = 120
+	Catch ex As Exception
+	End Try
+End Sub
+Private Sub btn100_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn100.Click
+	Try
+		AxTextToSpeech1.Speed = 100
+	Catch ex As Exception
+	End Try
+End Sub
+Private Sub btn80_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn80.Click
+	Try
+		AxTextToSpeech1.Speed = 80
+	Catch ex As Exception
+	End Try
+End Sub
+Private Sub btn0_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn0.Click
+	BUKVA = "0"
+	BukvuNaMesto()
+End Sub
+Private Sub btn1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn1.Click
+	BUKVA = "1"
+	BukvuNaMesto()
+End Sub
+Private Sub btn2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn2.Click
+	BUKVA = "2"
+	BukvuNaMesto()
+End Sub
+Private Sub btn3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn3.Click
+	BUKVA = "3"
+	BukvuNaMesto()
+End Sub
+Private Sub btn4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn4.Click
+	BUKVA = "4"
+	BukvuNaMesto()
+End Sub
+Private Sub btn5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn5.Click
+	BUKVA = "5"
+	BukvuNaMesto()
+End Sub
+Private Sub btn6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn6.Click
+	BUKVA = "6"
+	BukvuNaMesto()
+End Sub
+Private Sub btn7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn7.Click
+	BUKVA = "7"
+	BukvuNaMesto()
+End Sub
+Private Sub btn8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn8.Click
+	BUKVA = "8"
+	BukvuNaMesto()
+End Sub
+Private Sub btn9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn9.Click
+	BUKVA = "9"
+	BukvuNaMesto()
+End Sub
+Private Sub btnSpace_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSpace.Click
+	BUKVA = " "
+	BukvuNaMesto()
+End Sub
 
 End Class
