@@ -110,4 +110,51 @@ Partial Public Class Tolmatch
             AxTextToSpeech1.Speak(Label20.Text)
         End If
     End Sub
+
+    ''' <summary>
+    ''' Shows the box for the English translation of the next saved word.
+    ''' </summary>
+    Private Sub BtnAddTrans_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnAddTrans.Click
+        boxEngTrans.Visible = True
+        boxEngTrans.Focus()
+        engtransDONE = True
+    End Sub
+
+    ''' <summary>
+    ''' Adds the word in the letter boxes, after its translation when one was added, to ComboBox11
+    ''' and as one line to the file that Form1_Load reads.
+    ''' </summary>
+    Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
+        ' MoznoGovorit copies the 27 boxes into textVboxe, which joins them as READ does.
+        MoznoGovorit()
+        SLOVO = String.Join("", textVboxe)
+        If SLOVO = "" Then Exit Sub
+        If engtransDONE = True Then SLOVO = boxEngTrans.Text & "          " & SLOVO
+        ComboBox11.Items.Add(SLOVO)
+        Try
+            secondTimeWriter = New System.IO.StreamWriter("C:\Program Files\FriendRU\UsersWords.exe", True)
+            secondTimeWriter.WriteLine(SLOVO)
+            secondTimeWriter.Close()
+        Catch ex As Exception
+        End Try
+        boxEngTrans.Clear()
+        boxEngTrans.Visible = False
+        engtransDONE = False
+    End Sub
+
+    ''' <summary>
+    ''' Removes the chosen entry from ComboBox11 and writes the file again with the entries left.
+    ''' </summary>
+    Private Sub btnRemove_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRemove.Click
+        If ComboBox11.SelectedIndex = -1 Then Exit Sub
+        ComboBox11.Items.RemoveAt(ComboBox11.SelectedIndex)
+        Try
+            secondTimeWriter = New System.IO.StreamWriter("C:\Program Files\FriendRU\UsersWords.exe", False)
+            For Each UserWord As String In ComboBox11.Items
+                secondTimeWriter.WriteLine(UserWord)
+            Next
+            secondTimeWriter.Close()
+        Catch ex As Exception
+        End Try
+    End Sub
 End Class

@@ -56,4 +56,53 @@ Public Class TolmatchTests
         form.btnBlue.PerformClick()
         Assert.All(KeyNames, Sub(name) Assert.Equal(Color.Blue, form.Controls.Find(name, True)(0).BackColor))
     End Sub
+
+    Private Const Words As String = "C:\Program Files\FriendRU\UsersWords.exe"
+
+    <Fact>
+    Public Sub SaveKeepsWordsWithAndWithoutTranslationForTheNextStart()
+        Dim form As Tolmatch = OpenTolmatch()
+        form.Button28.PerformClick()
+        form.Button23.PerformClick()
+        form.BtnAddTrans.PerformClick()
+        Assert.True(form.boxEngTrans.Visible)
+        form.boxEngTrans.Text = "YES"
+        form.btnSave.PerformClick()
+        Assert.False(form.boxEngTrans.Visible)
+        Assert.Equal("", form.boxEngTrans.Text)
+        form.Button6.PerformClick()
+        form.Button28.PerformClick()
+        form.btnSave.PerformClick()
+
+        Dim saved As String() = {"YES          ДА", "Д"}
+        Assert.Equal(saved, File.ReadAllLines(Words))
+        Assert.Equal(saved.OrderBy(Function(w) w), form.ComboBox11.Items.Cast(Of String)().OrderBy(Function(w) w))
+        Dim nextStart As New Tolmatch()
+        nextStart.Show()
+        Assert.Equal(saved.OrderBy(Function(w) w), nextStart.ComboBox11.Items.Cast(Of String)().OrderBy(Function(w) w))
+    End Sub
+
+    <Fact>
+    Public Sub RemoveTakesOutOnlyTheChosenEntry()
+        File.WriteAllLines(Words, {"ДА", "НЕТ"})
+        Dim form As Tolmatch = OpenTolmatch()
+        form.btnRemove.PerformClick()
+        Assert.Equal(2, form.ComboBox11.Items.Count)
+        Assert.Equal({"ДА", "НЕТ"}, File.ReadAllLines(Words))
+
+        form.ComboBox11.SelectedItem = "НЕТ"
+        form.btnRemove.PerformClick()
+        Assert.Equal({"ДА"}, form.ComboBox11.Items.Cast(Of String)())
+        Assert.Equal({"ДА"}, File.ReadAllLines(Words))
+    End Sub
+
+    <Fact>
+    Public Sub SaveWithEmptyBoxesSavesNothing()
+        Dim form As Tolmatch = OpenTolmatch()
+        form.BtnAddTrans.PerformClick()
+        form.boxEngTrans.Text = "YES"
+        form.btnSave.PerformClick()
+        Assert.Equal(0, form.ComboBox11.Items.Count)
+        Assert.False(File.Exists(Words))
+    End Sub
 End Class
