@@ -105,4 +105,77 @@ Public Class TolmatchTests
         Assert.Equal(0, form.ComboBox11.Items.Count)
         Assert.False(File.Exists(Words))
     End Sub
+
+    <Fact>
+    Public Sub MenuItemSpeaksItsPhrase()
+        Dim form As Tolmatch = OpenTolmatch()
+        form.MenuItem51.PerformClick()
+        Assert.Equal({"Я ХОЧЮУУ ПИИТЬ ПЕПСИ "}, SpokenTexts(1))
+    End Sub
+
+    <Fact>
+    Public Sub ChosenListPhraseIsSpokenKeptAndRepeated()
+        Dim form As Tolmatch = OpenTolmatch()
+        form.ComboBox1.SelectedIndex = 0
+        Dim phrase As String = "Any luck?                                                УДАЧНО?"
+        Assert.Equal(phrase, form.Label14.Text)
+        Assert.Equal({phrase}, SpokenTexts(1))
+        form.Button2.PerformClick()
+        Assert.Equal({phrase, phrase}, SpokenTexts(2))
+    End Sub
+
+    <Fact>
+    Public Sub ChosenVocabularyWordIsSpokenAndRepeated()
+        File.WriteAllLines(Words, {"ДА"})
+        Dim form As Tolmatch = OpenTolmatch()
+        form.ComboBox11.SelectedIndex = 0
+        Assert.Equal({"ДА"}, SpokenTexts(1))
+        form.ButtonPovtor.PerformClick()
+        Assert.Equal({"ДА", "ДА"}, SpokenTexts(2))
+    End Sub
+
+    <Fact>
+    Public Sub EndMarkKeysPlaceOneMarkAndClearEmptiesTheBoxes()
+        Dim form As Tolmatch = OpenTolmatch()
+        form.Button28.PerformClick()
+        form.Button40.PerformClick()
+        form.Button41.PerformClick()
+        form.Button40.PerformClick()
+        Assert.Equal("!", form.Text2.Text)
+        Assert.Equal("", form.Text3.Text)
+        form.Button6.PerformClick()
+        Assert.Equal("", form.Text1.Text & form.Text2.Text)
+    End Sub
+
+    <Fact>
+    Public Sub LetteringColourKeyRecoloursAllKeys()
+        Dim form As Tolmatch = OpenTolmatch()
+        form.btnFred.PerformClick()
+        Assert.All(KeyNames, Sub(name) Assert.Equal(Color.Red, form.Controls.Find(name, True)(0).ForeColor))
+    End Sub
+
+    Friend Shared Sub MoveOver(ByVal picture As PictureBox, ByVal x As Integer, ByVal y As Integer)
+        Cursor.Position = New Point(x, y)
+        GetType(Control).GetMethod("OnMouseMove", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(picture, {New MouseEventArgs(MouseButtons.None, 0, 0, 0, 0)})
+    End Sub
+
+    <Fact>
+    Public Sub PickersReadWeightHeightTimeAndTemperatureFromThePointer()
+        Dim form As Tolmatch = OpenTolmatch()
+        MoveOver(form.PictureBox1, 190, 400)
+        Assert.Equal({"120.5", "265.1"}, {form.TextBox3.Text, form.TextBox1.Text})
+        MoveOver(form.PictureBox2, 190, 300)
+        Assert.Equal({"154", "5", "0.6"}, {form.TextBox4.Text, form.TextBox2.Text, form.TextBox5.Text})
+        MoveOver(form.PictureBox3, 509, 100)
+        Assert.Equal("15 : 07", form.TextBox6.Text)
+        MoveOver(form.PictureBox4, 58, 380)
+        Assert.Equal({"20.5", "68.9"}, {form.TextBox8.Text, form.TextBox7.Text})
+    End Sub
+
+    <Fact>
+    Public Sub ClockShowsTimeAndDate()
+        Dim form As Tolmatch = OpenTolmatch()
+        PitonTests.RaiseTick(form.Timer1)
+        Assert.EndsWith(" " & Now.ToLongDateString, form.Label1.Text)
+    End Sub
 End Class
