@@ -1,8 +1,8 @@
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' Each test runs in a new temporary working directory (the program keeps its files there), with a
-''' recording espeak-ng first on PATH: it appends each text it is handed, after its arguments.
+''' Each test runs in a new temporary working directory (the program keeps its files there), with the
+''' recording espeak-ng script of this folder first on PATH.
 ''' </summary>
 Public MustInherit Class FormTest
     Implements IDisposable
@@ -14,10 +14,7 @@ Public MustInherit Class FormTest
     Protected Sub New()
         Directory.CreateDirectory(WorkDir)
         Environment.CurrentDirectory = WorkDir
-        Dim script As String = Path.Combine(WorkDir, "espeak-ng")
-        File.WriteAllText(script, "#!/bin/sh" & vbLf & "t=$(cat); printf '%s|%s\n' ""$*"" ""$t"" >> '" & SpeechLog & "'" & vbLf)
-        Process.Start("chmod", "+x " & script).WaitForExit()
-        Environment.SetEnvironmentVariable("PATH", WorkDir & ":" & oldPath)
+        Environment.SetEnvironmentVariable("PATH", AppDomain.CurrentDomain.BaseDirectory & ":" & oldPath)
     End Sub
 
     Protected ReadOnly Property SpeechLog As String
