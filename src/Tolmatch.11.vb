@@ -81,12 +81,13 @@ Partial Public Class Tolmatch
 
     Private Sub PictureBox2_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox2.MouseMove
         ' The value rises by 0.7 per pixel above screen row 520. Points below that row are clamped
-        ' to zero.
+        ' to zero, and points high enough to pass eight feet (8 * 30.5 = 244) are held at 244.
         decPoct = (MousePosition.Y - 520) * (-1)
 
         decPoct = decPoct * 0.7
 
         If decPoct < 0 Then decPoct = 0
+        If decPoct > 244 Then decPoct = 244
 
 
         ' Assigning to an Integer rounds to the nearest whole number, with ties going to the even
@@ -114,17 +115,15 @@ Partial Public Class Tolmatch
 
         If decPoct > 6 And decPoct < 7 Then decPoct = 6
 
-        ' Anything above 7 is held at 7, so from here on the TextBox5 figure below is no longer
-        ' bounded.
+        ' Anything above 7, up to the 8 held above, is held at 7.
         If decPoct > 7 Then decPoct = 7
 
         TextBox2.Text = CStr(decPoct)
 
 
         ' This is the part of intPoct left after the whole 30.5 steps, divided by 2.5 (30.5 /
-        ' 12.2). Below the cap it runs from 0 to about 12.2. Example: Y = 300 gives 154, quotient
-        ' 5, remainder 154 - 152.5 = 1.5, shown as 0.6. Past the cap it keeps growing: Y = 100
-        ' gives 294, and (294 - 213.5) / 2.5 = 32.2.
+        ' 12.2). It runs from 0 to 12.2. Example: Y = 300 gives 154, quotient 5, remainder 154 -
+        ' 152.5 = 1.5, shown as 0.6. Y = 100 gives 294, held at 244, and (244 - 213.5) / 2.5 = 12.2.
         TextBox5.Text = CStr((intPoct - CDbl(decPoct) * 30.5) / (30.5 / 12.2))
 
     End Sub

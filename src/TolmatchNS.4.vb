@@ -55,6 +55,7 @@ Partial Public Class TolmatchNS
         decPoct = CType((Control.MousePosition.Y - 520) * (-1), Decimal)
         decPoct = CType(decPoct * 0.7, Decimal)
         If decPoct < 0 Then decPoct = 0
+        If decPoct > 244 Then decPoct = 244
         intPoct = CType(decPoct, Int32)
         TextBox4.Text = intPoct
         decPoct = Convert.ToDouble(decPoct) / 30.5

@@ -166,6 +166,8 @@ Public Class TolmatchTests
         Assert.Equal({"120.5", "265.1"}, {form.TextBox3.Text, form.TextBox1.Text})
         MoveOver(form.PictureBox2, 190, 300)
         Assert.Equal({"154", "5", "0.6"}, {form.TextBox4.Text, form.TextBox2.Text, form.TextBox5.Text})
+        MoveOver(form.PictureBox2, 190, 100)
+        Assert.Equal({"244", "7", "12.2"}, {form.TextBox4.Text, form.TextBox2.Text, form.TextBox5.Text})
         MoveOver(form.PictureBox3, 509, 100)
         Assert.Equal("15 : 07", form.TextBox6.Text)
         MoveOver(form.PictureBox4, 58, 380)
