@@ -169,7 +169,7 @@ Partial Public Class Piton
 
 #Region "Games"
 
-    Private Sub exitgame_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitGame.Click
+    Private Sub ExitGame_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitGame.Click
 
         Close()
 

@@ -647,7 +647,7 @@ Partial Class Tolmatch
         Me.Text7 = New System.Windows.Forms.TextBox()
         Me.Text8 = New System.Windows.Forms.TextBox()
         Me.Text9 = New System.Windows.Forms.TextBox()
-        Me.Tex10 = New System.Windows.Forms.TextBox()
+        Me.Text10 = New System.Windows.Forms.TextBox()
         Me.Text11 = New System.Windows.Forms.TextBox()
         Me.Text12 = New System.Windows.Forms.TextBox()
         Me.Text13 = New System.Windows.Forms.TextBox()

@@ -389,17 +389,17 @@ Partial Public Class Tolmatch
         Me.Text9.Text = "E"
         Me.Text9.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
-        'Tex10
+        'Text10
         '
-        Me.Tex10.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.Tex10.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
-        Me.Tex10.Location = New System.Drawing.Point(512, 384)
-        Me.Tex10.Name = "Tex10"
-        Me.Tex10.ReadOnly = True
-        Me.Tex10.Size = New System.Drawing.Size(16, 13)
-        Me.Tex10.TabIndex = 59
-        Me.Tex10.Text = "A"
-        Me.Tex10.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.Text10.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.Text10.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
+        Me.Text10.Location = New System.Drawing.Point(512, 384)
+        Me.Text10.Name = "Text10"
+        Me.Text10.ReadOnly = True
+        Me.Text10.Size = New System.Drawing.Size(16, 13)
+        Me.Text10.TabIndex = 59
+        Me.Text10.Text = "A"
+        Me.Text10.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Text11
         '

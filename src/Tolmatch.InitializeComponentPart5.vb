@@ -641,7 +641,7 @@ Partial Public Class Tolmatch
         Me.Controls.Add(Text13)
         Me.Controls.Add(Text12)
         Me.Controls.Add(Text11)
-        Me.Controls.Add(Tex10)
+        Me.Controls.Add(Text10)
         Me.Controls.Add(Text9)
         Me.Controls.Add(Text8)
         Me.Controls.Add(Text7)

@@ -151,7 +151,7 @@ End Sub
 Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
 	' The 27 boxes are joined in fill order. Empty boxes add nothing, so a gap closes up: with
 	' Text1 = "Д", Text2 = "" and Text3 = "А", SLOVO is "ДА".
-	SLOVO = Text1.Text & Text2.Text & Text3.Text & Text4.Text & Text5.Text & Text6.Text & Text7.Text & Text8.Text & Text9.Text & Tex10.Text & Text11.Text & Text12.Text & Text13.Text & Text14.Text & Text15.Text & Text16.Text & Text17.Text & Text18.Text & Text19.Text & Text20.Text & Text21.Text & Text22.Text & Text23.Text & Text24.Text & Text25.Text & Text26.Text & Text27.Text
+	SLOVO = Text1.Text & Text2.Text & Text3.Text & Text4.Text & Text5.Text & Text6.Text & Text7.Text & Text8.Text & Text9.Text & Text10.Text & Text11.Text & Text12.Text & Text13.Text & Text14.Text & Text15.Text & Text16.Text & Text17.Text & Text18.Text & Text19.Text & Text20.Text & Text21.Text & Text22.Text & Text23.Text & Text24.Text & Text25.Text & Text26.Text & Text27.Text
 	' UcanSpeak is set to False before MoznoGovorit runs, so the word is spoken only if the flag
 	' is True once that call returns. A True from an earlier click does not count.
 	UcanSpeak = False
@@ -187,7 +187,7 @@ Private Sub MoznoGovorit()
 	textVboxe(7) = Text7.Text
 	textVboxe(8) = Text8.Text
 	textVboxe(9) = Text9.Text
-	textVboxe(10) = Tex10.Text
+	textVboxe(10) = Text10.Text
 	textVboxe(11) = Text11.Text
 	textVboxe(12) = Text12.Text
 	textVboxe(13) = Text13.Text
@@ -224,7 +224,7 @@ Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.Event
 	Text7.Clear()
 	Text8.Clear()
 	Text9.Clear()
-	Tex10.Clear()
+	Text10.Clear()
 	Text11.Clear()
 	Text12.Clear()
 	Text13.Clear()
@@ -279,9 +279,9 @@ Private Sub Text8_TextChanged(ByVal sender As System.Object, ByVal e As System.E
 	Text9.Focus()
 End Sub
 Private Sub Text9_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Text9.TextChanged
-	Tex10.Focus()
+	Text10.Focus()
 End Sub
-Private Sub Tex10_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tex10.TextChanged
+Private Sub Tex10_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Text10.TextChanged
 	Text11.Focus()
 End Sub
 Private Sub Text11_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Text11.TextChanged
@@ -348,8 +348,8 @@ Private Sub BukvuNaMesto()
 		Text8.Text = BUKVA
 	ElseIf Text9.Text = "" Then
 		Text9.Text = BUKVA
-	ElseIf Tex10.Text = "" Then
-		Tex10.Text = BUKVA
+	ElseIf Text10.Text = "" Then
+		Text10.Text = BUKVA
 	ElseIf Text11.Text = "" Then
 		Text11.Text = BUKVA
 	ElseIf Text12.Text = "" Then
@@ -552,8 +552,8 @@ Private Sub Button40_Click(ByVal sender As System.Object, ByVal e As System.Even
 
 	' A "!" is added only when none of Text1 to Text20 already holds "!" or "?". These boxes
 	' therefore carry at most one end mark of either kind: after "ДА?", a click here does nothing.
-	If (Text1.Text <> "!") And (Text2.Text <> "!") And (Text3.Text <> "!") And (Text4.Text <> "!") And (Text5.Text <> "!") And (Text6.Text <> "!") And (Text7.Text <> "!") And (Text8.Text <> "!") And (Text9.Text <> "!") And (Tex10.Text <> "!") And (Text11.Text <> "!") And (Text12.Text <> "!") And (Text13.Text <> "!") And (Text14.Text <> "!") And (Text15.Text <> "!") And (Text16.Text <> "!") And (Text17.Text <> "!") And (Text18.Text <> "!") And (Text19.Text <> "!") And (Text20.Text <> "!") Then
-		If (Text1.Text <> "?") And (Text2.Text <> "?") And (Text3.Text <> "?") And (Text4.Text <> "?") And (Text5.Text <> "?") And (Text6.Text <> "?") And (Text7.Text <> "?") And (Text8.Text <> "?") And (Text9.Text <> "?") And (Tex10.Text <> "?") And (Text11.Text <> "?") And (Text12.Text <> "?") And (Text13.Text <> "?") And (Text14.Text <> "?") And (Text15.Text <> "?") And (Text16.Text <> "?") And (Text17.Text <> "?") And (Text18.Text <> "?") And (Text19.Text <> "?") And (Text20.Text <> "?") Then
+	If (Text1.Text <> "!") And (Text2.Text <> "!") And (Text3.Text <> "!") And (Text4.Text <> "!") And (Text5.Text <> "!") And (Text6.Text <> "!") And (Text7.Text <> "!") And (Text8.Text <> "!") And (Text9.Text <> "!") And (Text10.Text <> "!") And (Text11.Text <> "!") And (Text12.Text <> "!") And (Text13.Text <> "!") And (Text14.Text <> "!") And (Text15.Text <> "!") And (Text16.Text <> "!") And (Text17.Text <> "!") And (Text18.Text <> "!") And (Text19.Text <> "!") And (Text20.Text <> "!") Then
+		If (Text1.Text <> "?") And (Text2.Text <> "?") And (Text3.Text <> "?") And (Text4.Text <> "?") And (Text5.Text <> "?") And (Text6.Text <> "?") And (Text7.Text <> "?") And (Text8.Text <> "?") And (Text9.Text <> "?") And (Text10.Text <> "?") And (Text11.Text <> "?") And (Text12.Text <> "?") And (Text13.Text <> "?") And (Text14.Text <> "?") And (Text15.Text <> "?") And (Text16.Text <> "?") And (Text17.Text <> "?") And (Text18.Text <> "?") And (Text19.Text <> "?") And (Text20.Text <> "?") Then
 
 			BUKVA = "!"
 			BukvuNaMesto()
@@ -564,8 +564,8 @@ End Sub
 Private Sub Button41_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button41.Click
 	' This is the same guard as in Button40, so "?" and "!" exclude each other. Whichever mark is
 	' placed first blocks both buttons until its box is cleared.
-	If (Text1.Text <> "!") And (Text2.Text <> "!") And (Text3.Text <> "!") And (Text4.Text <> "!") And (Text5.Text <> "!") And (Text6.Text <> "!") And (Text7.Text <> "!") And (Text8.Text <> "!") And (Text9.Text <> "!") And (Tex10.Text <> "!") And (Text11.Text <> "!") And (Text12.Text <> "!") And (Text13.Text <> "!") And (Text14.Text <> "!") And (Text15.Text <> "!") And (Text16.Text <> "!") And (Text17.Text <> "!") And (Text18.Text <> "!") And (Text19.Text <> "!") And (Text20.Text <> "!") Then
-		If (Text1.Text <> "?") And (Text2.Text <> "?") And (Text3.Text <> "?") And (Text4.Text <> "?") And (Text5.Text <> "?") And (Text6.Text <> "?") And (Text7.Text <> "?") And (Text8.Text <> "?") And (Text9.Text <> "?") And (Tex10.Text <> "?") And (Text11.Text <> "?") And (Text12.Text <> "?") And (Text13.Text <> "?") And (Text14.Text <> "?") And (Text15.Text <> "?") And (Text16.Text <> "?") And (Text17.Text <> "?") And (Text18.Text <> "?") And (Text19.Text <> "?") And (Text20.Text <> "?") Then
+	If (Text1.Text <> "!") And (Text2.Text <> "!") And (Text3.Text <> "!") And (Text4.Text <> "!") And (Text5.Text <> "!") And (Text6.Text <> "!") And (Text7.Text <> "!") And (Text8.Text <> "!") And (Text9.Text <> "!") And (Text10.Text <> "!") And (Text11.Text <> "!") And (Text12.Text <> "!") And (Text13.Text <> "!") And (Text14.Text <> "!") And (Text15.Text <> "!") And (Text16.Text <> "!") And (Text17.Text <> "!") And (Text18.Text <> "!") And (Text19.Text <> "!") And (Text20.Text <> "!") Then
+		If (Text1.Text <> "?") And (Text2.Text <> "?") And (Text3.Text <> "?") And (Text4.Text <> "?") And (Text5.Text <> "?") And (Text6.Text <> "?") And (Text7.Text <> "?") And (Text8.Text <> "?") And (Text9.Text <> "?") And (Text10.Text <> "?") And (Text11.Text <> "?") And (Text12.Text <> "?") And (Text13.Text <> "?") And (Text14.Text <> "?") And (Text15.Text <> "?") And (Text16.Text <> "?") And (Text17.Text <> "?") And (Text18.Text <> "?") And (Text19.Text <> "?") And (Text20.Text <> "?") Then
 			BUKVA = "?"
 			BukvuNaMesto()
 		End If

@@ -1,7 +1,7 @@
 Partial Public Class Tolmatch
     Inherits System.Windows.Forms.Form
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Tolmatch_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' The Catch receives any failure of the speech control here, not only a missing
             ' Russian voice. The greeting is spoken before the phrase file is read.

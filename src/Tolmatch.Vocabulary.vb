@@ -122,7 +122,7 @@ Partial Public Class Tolmatch
 
     ''' <summary>
     ''' Adds the word in the letter boxes, after its translation when one was added, to ComboBox11
-    ''' and as one line to the file that Form1_Load reads.
+    ''' and as one line to the file that Tolmatch_Load reads.
     ''' </summary>
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         ' MoznoGovorit copies the 27 boxes into textVboxe, which joins them as READ does.

@@ -38,11 +38,7 @@ Partial Public Class Tolmatch
     Friend WithEvents Text13 As System.Windows.Forms.TextBox
     Friend WithEvents Text12 As System.Windows.Forms.TextBox
     Friend WithEvents Text11 As System.Windows.Forms.TextBox
-    ''' <summary>
-    ''' This text box is named Tex10, not Text10, unlike the Text1 to Text27 series around it. A
-    ''' Handles clause or any other reference to Text10 will not resolve against this class.
-    ''' </summary>
-    Friend WithEvents Tex10 As System.Windows.Forms.TextBox
+    Friend WithEvents Text10 As System.Windows.Forms.TextBox
     Friend WithEvents Text9 As System.Windows.Forms.TextBox
     Friend WithEvents Text8 As System.Windows.Forms.TextBox
     Friend WithEvents Text7 As System.Windows.Forms.TextBox
