@@ -72,7 +72,7 @@ Partial Public Class Tolmatch
 
         ' decVes is overwritten here and no longer holds the TextBox3 value. Example: 120.5 * 2.2
         ' = 265.1 in TextBox1.
-        decVes = CDec(decVes * 2.2)
+        decVes = decVes * 2.2
 
         TextBox1.Text = CStr(decVes)
 
@@ -92,7 +92,7 @@ Partial Public Class Tolmatch
 
         ' Assigning to an Integer rounds to the nearest whole number, with ties going to the even
         ' one, so 10.5 shows as 10. decPoct keeps its fraction for the steps below.
-        intPoct = CDec(decPoct)
+        intPoct = decPoct
 
         TextBox4.Text = CStr(intPoct)
 
@@ -124,7 +124,7 @@ Partial Public Class Tolmatch
         ' This is the part of intPoct left after the whole 30.5 steps, divided by 2.5 (30.5 /
         ' 12.2). It runs from 0 to 12.2. Example: Y = 300 gives 154, quotient 5, remainder 154 -
         ' 152.5 = 1.5, shown as 0.6. Y = 100 gives 294, held at 244, and (244 - 213.5) / 2.5 = 12.2.
-        TextBox5.Text = CStr((intPoct - CDbl(decPoct) * 30.5) / (30.5 / 12.2))
+        TextBox5.Text = CStr((intPoct - decPoct * 30.5) / (30.5 / 12.2))
 
     End Sub
 
@@ -163,7 +163,7 @@ Partial Public Class Tolmatch
         decTempCD = (MousePosition.X - 8) * 0.01
         ' The fraction is dropped at or below 0.1, which covers X up to 18. It has no upper bound,
         ' so it can add more than one degree.
-        If CDbl(decTempCD) <= 0.1 Then decTempCD = 0
+        If decTempCD <= 0.1 Then decTempCD = 0
         ' The value is rounded to whole degrees before the fraction is added. Steps of 0.4 never
         ' land on a half, so no ties arise.
         decTempC = CInt(decTempC)
@@ -175,7 +175,7 @@ Partial Public Class Tolmatch
         ' Celsius to Fahrenheit. Example: Y = 380, X = 58 gives 20 + 0.5 = 20.5 °C, and 20.5 * 1.8
         ' + 32 = 68.9 °F. Storing the Double in a Decimal keeps at most 15 significant digits,
         ' which keeps binary noise out of the text.
-        decTempF = CDbl(decTempC) * 1.8 + 32
+        decTempF = decTempC * 1.8 + 32
 
         TextBox8.Text = CStr(decTempC)
         TextBox7.Text = CStr(decTempF)

@@ -46,19 +46,19 @@ Partial Public Class TolmatchNS
         decVes = Convert.ToInt32(decVes)
         decVes = decVes + decVesD
         TextBox3.Text = decVes
-        decVes = Convert.ToDouble(decVes) * 2.2
+        decVes = decVes * 2.2
         TextBox1.Text = decVes
     End Sub
 
     Private Sub PictureBox2_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox2.MouseMove
         ' Example: Y=320 gives 140 days, 4 months, remainder (140-122)/2.5 = 7.2.
-        decPoct = CType((Control.MousePosition.Y - 520) * (-1), Decimal)
-        decPoct = CType(decPoct * 0.7, Decimal)
+        decPoct = (Control.MousePosition.Y - 520) * (-1)
+        decPoct = decPoct * 0.7
         If decPoct < 0 Then decPoct = 0
         If decPoct > 244 Then decPoct = 244
-        intPoct = CType(decPoct, Int32)
+        intPoct = decPoct
         TextBox4.Text = intPoct
-        decPoct = Convert.ToDouble(decPoct) / 30.5
+        decPoct = decPoct / 30.5
         ' These steps truncate to whole months and cap at 7; exact whole values already pass
         ' through unchanged.
         If decPoct > 0 And decPoct < 1 Then decPoct = 0
@@ -70,7 +70,7 @@ Partial Public Class TolmatchNS
         If decPoct > 6 And decPoct < 7 Then decPoct = 6
         If decPoct > 7 Then decPoct = 7
         TextBox2.Text = decPoct
-        TextBox5.Text = (intPoct - Convert.ToDouble(decPoct) * 30.5) / 2.5
+        TextBox5.Text = (intPoct - decPoct * 30.5) / 2.5
     End Sub
 
     Private Sub PictureBox3_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox3.MouseMove
