@@ -51,7 +51,7 @@ Partial Public Class TolmatchNS
     End Sub
 
     Private Sub PictureBox2_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox2.MouseMove
-        ' Example: Y=320 gives 140 days, 4 months, remainder (140-122)/2.5 = 7.2.
+        ' Example: Y=320 gives 140 cm, 4 ft, remainder (140-122)/2.5 = 7.2 inches.
         decPoct = (Control.MousePosition.Y - 520) * (-1)
         decPoct = decPoct * 0.7
         If decPoct < 0 Then decPoct = 0
@@ -59,7 +59,7 @@ Partial Public Class TolmatchNS
         intPoct = decPoct
         TextBox4.Text = intPoct
         decPoct = decPoct / 30.5
-        ' These steps truncate to whole months and cap at 7; exact whole values already pass
+        ' These steps truncate to whole feet and cap at 7; exact whole values already pass
         ' through unchanged.
         If decPoct > 0 And decPoct < 1 Then decPoct = 0
         If decPoct > 1 And decPoct < 2 Then decPoct = 1
