@@ -6,10 +6,7 @@ Option Explicit On
 Imports System
 Imports System.ComponentModel
 Imports System.Runtime.Serialization.Formatters.Binary
-Imports AxWMPLib
 Imports AxHTTSLib
-Imports WMPLib
-Imports HTTSLib
 Imports Microsoft.VisualBasic
 
 

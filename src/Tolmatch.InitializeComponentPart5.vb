@@ -1,6 +1,3 @@
-Imports AxWMPLib
-
-
 Partial Public Class Tolmatch
     Inherits System.Windows.Forms.Form
 
