@@ -281,7 +281,7 @@ End Sub
 Private Sub Text9_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Text9.TextChanged
 	Text10.Focus()
 End Sub
-Private Sub Tex10_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Text10.TextChanged
+Private Sub Text10_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Text10.TextChanged
 	Text11.Focus()
 End Sub
 Private Sub Text11_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Text11.TextChanged
